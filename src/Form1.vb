@@ -1,0 +1,43 @@
+''' <summary>
+''' The main window. Each handler hands the user's step on to Module1, which does the work on the
+''' default instance of this form.
+''' </summary>
+Public Class Form1
+    Private Sub TextBox21_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox21.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            zizo = Val(TextBox4.Text)
+            checko()
+            If Not (isempty(TextBox6.Text) Or isempty(TextBox4.Text) Or isempty(TextBox21.Text)) Then dodo()
+        End If
+    End Sub
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        rationo = ComboBox1.Text
+        ratio = Val(ComboBox1.Text)
+    End Sub
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
+        altitudo = ComboBox3.Text
+        alty = Val(ComboBox3.Text)
+        mayoo()
+    End Sub
+    Private Sub ComboBox3_KeyDown(sender As Object, e As KeyEventArgs) Handles ComboBox3.KeyDown
+        If e.KeyCode = Keys.Enter Then ComboBox3_SelectedIndexChanged(sender, e)
+    End Sub
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+        rere()
+    End Sub
+    Private Sub ComboBox2_KeyDown(sender As Object, e As KeyEventArgs) Handles ComboBox2.KeyDown
+        If e.KeyCode = Keys.Enter Then rere()
+    End Sub
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        yayaya()
+    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        diso(Me, False, 1)
+    End Sub
+    Private Sub Numeric_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox6.KeyPress, TextBox21.KeyPress, TextBox4.KeyPress, ComboBox3.KeyPress
+        e.Handled = OnlyNumeric(Asc(e.KeyChar))
+    End Sub
+    Private Sub TextBox18_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox18.KeyPress
+        e.Handled = OnlyCharacter(Asc(e.KeyChar))
+    End Sub
+End Class
