@@ -31,6 +31,16 @@ Public Class Form1
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
         yayaya()
     End Sub
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        projecto = TextBox11.Text
+        buildo = TextBox12.Text
+        roomo = TextBox4.Text
+        namo = TextBox19.Text
+        specifco = TextBox9.Text
+        fillingo = (q / ncylin).ToString("0.00") & " kg"
+        reporto(False)
+        Form3.Show()
+    End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         diso(Me, False, 1)
     End Sub

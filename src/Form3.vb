@@ -2,4 +2,7 @@
 ''' The report that Module1.reporto writes into ListBox1.
 ''' </summary>
 Public Class Form3
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        reporto(True)
+    End Sub
 End Class

@@ -28,6 +28,11 @@ Public Class Form1Tests
         Raise(F.PictureBox4, "OnClick", EventArgs.Empty)
     End Sub
 
+    Private Function Report() As String
+        Raise(F.PictureBox3, "OnClick", EventArgs.Empty)
+        Return String.Join(" | ", Linq.Enumerable.Cast(Of Object)(Global.FM200.My.MyProject.Forms.Form3.ListBox1.Items))
+    End Function
+
     <Fact>
     Sub VolumeFromAreaAndHeight()
         F.TextBox4.Text = "12"
@@ -98,5 +103,28 @@ Public Class Form1Tests
         Raise(F.TextBox18, "OnKeyPress", number)
         Assert.False(capital.Handled)
         Assert.True(number.Handled)
+    End Sub
+
+    <Fact>
+    Sub ReportShowsTheCalculation()
+        F.TextBox11.Text = "Tower"
+        Calculate("150")
+        Dim lines = Report()
+        Assert.Contains("Project Name : Tower", lines)
+        Assert.Contains("Specific Volume = 0.1373 kg/m3", lines)
+        Assert.Contains("w = 55 kg", lines)
+        Assert.Contains("Number of Cylinders = 1", lines)
+        Assert.Contains("Size of Cylinder = 51 Lit.", lines)
+        Assert.Contains("Filling capacity of each cylinder = 55.00 kg", lines)
+    End Sub
+
+    <Fact>
+    Sub ReportStaysEmptyWithoutAltitudeFactorOrWeight()
+        Calculate("150")
+        F.TextBox17.Text = ""
+        Assert.Equal("", Report())
+        Calculate("150")
+        F.TextBox1.Text = ""
+        Assert.Equal("", Report())
     End Sub
 End Class
