@@ -126,11 +126,11 @@ Module Module1
         ElseIf (alty > 1830 And alty < 2130) Then
             gego(2130, 0.75)
         ElseIf (alty > 2130 And alty < 2450) Then
-            gego(4500, 0.72)
+            gego(2450, 0.72)
         ElseIf (alty > 2450 And alty < 2740) Then
-            gego(4500, 0.69)
+            gego(2740, 0.69)
         ElseIf (alty > 2740 And alty < 3050) Then
-            gego(4500, 0.66)
+            gego(3050, 0.66)
 
         ElseIf (alty = 300) Then
             myform1.TextBox1.Text = "0.96"
@@ -207,7 +207,7 @@ Module Module1
             .TextBox7.Text = .TextBox5.Text
             cf = Convert.ToDouble(.TextBox8.Text)
             v = Convert.ToDouble(.TextBox7.Text)
-            ca = Convert.ToDouble(.TextBox9.Text)
+            ca = Convert.ToDouble(.TextBox1.Text)
             ' Agent weight in kg from volume v, specific volume s and concentration ratio in
             ' percent. For v = 100, s = 0.1373 and ratio = 7: 100 / 0.1373 = 728.33, and 7 / 93 =
             ' 0.0753, giving about 54.82. s must already be set by rere, and ratio must stay below

@@ -49,6 +49,10 @@ Public Class Form1Tests
     Sub AltitudeFactor()
         Enter(F.ComboBox3, "150")
         Assert.Equal("0.9800", F.TextBox1.Text)
+        Enter(F.ComboBox3, "2300")
+        Assert.Equal("0.7371", F.TextBox1.Text)
+        Enter(F.ComboBox3, "2600")
+        Assert.Equal("0.7058", F.TextBox1.Text)
         F.ComboBox3.SelectedIndex = 1
         Assert.Equal("0.96", F.TextBox1.Text)
         Assert.True(F.ComboBox2.Enabled)
@@ -116,6 +120,9 @@ Public Class Form1Tests
         Assert.Contains("Number of Cylinders = 1", lines)
         Assert.Contains("Size of Cylinder = 51 Lit.", lines)
         Assert.Contains("Filling capacity of each cylinder = 55.00 kg", lines)
+        Assert.Contains("Altitude Correction Factor = 0.98 |", lines)
+        Calculate("0")
+        Assert.Contains("Altitude Correction Factor = 1 |", Report())
     End Sub
 
     <Fact>
