@@ -300,8 +300,8 @@ Module Module1
             OnlyNumeric = True
         End If
     End Function
-    Function OnlyCharacter(ByVal key As String) As Boolean
-        If ((key >= "65" And key <= "90") Or (key >= "97" And key <= "122") Or key = "8") Then
+    Function OnlyCharacter(ByVal key As Integer) As Boolean
+        If ((key >= 65 And key <= 90) Or (key >= 97 And key <= 122) Or key = 8) Then
             OnlyCharacter = False
         Else
             OnlyCharacter = True

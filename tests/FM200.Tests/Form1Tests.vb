@@ -102,10 +102,12 @@ Public Class Form1Tests
         Raise(F.TextBox6, "OnKeyPress", letter)
         Assert.False(digit.Handled)
         Assert.True(letter.Handled)
-        Dim capital As New KeyPressEventArgs("A"c), number As New KeyPressEventArgs("5"c)
+        Dim capital As New KeyPressEventArgs("A"c), small As New KeyPressEventArgs("x"c), number As New KeyPressEventArgs("5"c)
         Raise(F.TextBox18, "OnKeyPress", capital)
+        Raise(F.TextBox18, "OnKeyPress", small)
         Raise(F.TextBox18, "OnKeyPress", number)
         Assert.False(capital.Handled)
+        Assert.False(small.Handled)
         Assert.True(number.Handled)
     End Sub
 
