@@ -276,10 +276,14 @@ Module Module1
                 .TextBox16.Text = "1"
                 ncylin = 1
             ElseIf q > 474 And q <= 948 Then
-                ' Two 423 cylinders are chosen only when half the weight exceeds 299, that is when
-                ' q is above 598. Between 474 and 598 nothing is written here.
+                ' Two cylinders share the weight: two 423 when half the weight exceeds 299, that is
+                ' when q is above 598, and two 267 between 474 and 598.
                 If q / 2.0 > 299 And q / 2.0 <= 598 Then
                     .TextBox14.Text = "423"
+                    .TextBox16.Text = "2"
+                    ncylin = 2
+                Else
+                    .TextBox14.Text = "267"
                     .TextBox16.Text = "2"
                     ncylin = 2
                 End If

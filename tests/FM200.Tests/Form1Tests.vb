@@ -18,9 +18,9 @@ Public Class Form1Tests
         Raise(control, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
-    Private Sub Calculate(altitude As String)
+    Private Sub Calculate(altitude As String, Optional area As String = "50")
         F.TextBox4.Text = "12"
-        F.TextBox6.Text = "50"
+        F.TextBox6.Text = area
         Enter(F.TextBox21, "2")
         F.ComboBox1.SelectedItem = "7%"
         Enter(F.ComboBox3, altitude)
@@ -83,6 +83,10 @@ Public Class Form1Tests
         Assert.False(F.TextBox6.Enabled)
         Assert.False(F.ComboBox1.Enabled)
         Assert.True(F.PictureBox3.Enabled)
+        Calculate("150", "500")
+        Assert.Equal("548.50", F.TextBox17.Text)
+        Assert.Equal("267", F.TextBox14.Text)
+        Assert.Equal("2", F.TextBox16.Text)
     End Sub
 
     <Fact>
