@@ -332,7 +332,7 @@ Module Module1
             ' TextBox3 figure changes with the ratio.
             Select Case Trim(rationo)
                 ' Only this ratio accepts every whole degree in a five-degree band and also sets
-                ' spvo and WV. The other ratios accept only 10, 15, 20, 25, 30, 35 and 40°C.
+                ' spvo. The other ratios accept only 10, 15, 20, 25, 30, 35 and 40°C.
                 Case "6%"
                     If temeraturo = "10°C" Or temeraturo = "11°C" Or temeraturo = "12°C" Or temeraturo = "13°C" Or temeraturo = "14°C" Then
                         .TextBox3.Text = "0.4834"
@@ -367,6 +367,8 @@ Module Module1
                     ElseIf temeraturo = "40°C" Then
                         .TextBox3.Text = "0.4324"
                         s = 0.1476
+                        spvo = 0.1476
+                        WV = 0.4324
                     End If
                 Case "6.25%"
                     If temeraturo = "10°C" Then
@@ -625,6 +627,8 @@ Module Module1
                         s = 0.1476
                     End If
             End Select
+            ' WV is the flooding factor of the matched row, for every ratio.
+            If s <> 0 Then WV = Val(.TextBox3.Text)
             .PictureBox4.Enabled = True
             .ComboBox2.Enabled = True
             .ComboBox2.Select()
@@ -644,8 +648,8 @@ Module Module1
         End Try
     End Function
     Sub reporto(repo As Boolean)
-        ' The report's flooding correction factor is taken from WV, which rere sets only for the
-        ' 6% ratio and leaves at 0 otherwise.
+        ' The report's flooding correction factor is taken from WV, which rere sets to the
+        ' flooding factor, and leaves at 0 for a pair missing from its tables.
         cf = WV
         With Form3
             ' The font is built from the current size, so it grows by two points on every call.

@@ -127,6 +127,7 @@ Public Class Form1Tests
         Assert.Contains("Size of Cylinder = 51 Lit.", lines)
         Assert.Contains("Filling capacity of each cylinder = 55.00 kg", lines)
         Assert.Contains("Altitude Correction Factor = 0.98 |", lines)
+        Assert.Contains("Flooding Correction Factor = 0.5483 |", lines)
         Calculate("0")
         Assert.Contains("Altitude Correction Factor = 1 |", Report())
     End Sub
