@@ -368,7 +368,6 @@ Module Module1
                         .TextBox3.Text = "0.4324"
                         s = 0.1476
                         spvo = 0.1476
-                        WV = 0.4324
                     End If
                 Case "6.25%"
                     If temeraturo = "10°C" Then
