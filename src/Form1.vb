@@ -6,8 +6,8 @@ Public Class Form1
     Private Sub TextBox21_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox21.KeyDown
         If e.KeyCode = Keys.Enter Then
             zizo = Val(TextBox4.Text)
-            checko()
-            If Not (isempty(TextBox6.Text) Or isempty(TextBox4.Text) Or isempty(TextBox21.Text)) Then dodo()
+            CheckInputs()
+            If Not (isempty(TextBox6.Text) Or isempty(TextBox4.Text) Or isempty(TextBox21.Text)) Then ComputeVolume()
         End If
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
@@ -17,19 +17,19 @@ Public Class Form1
     Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
         altitudo = ComboBox3.Text
         alty = Val(ComboBox3.Text)
-        mayoo()
+        ShowAltitudeFactor()
     End Sub
     Private Sub ComboBox3_KeyDown(sender As Object, e As KeyEventArgs) Handles ComboBox3.KeyDown
         If e.KeyCode = Keys.Enter Then ComboBox3_SelectedIndexChanged(sender, e)
     End Sub
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
-        rere()
+        ShowFloodingFactor()
     End Sub
     Private Sub ComboBox2_KeyDown(sender As Object, e As KeyEventArgs) Handles ComboBox2.KeyDown
-        If e.KeyCode = Keys.Enter Then rere()
+        If e.KeyCode = Keys.Enter Then ShowFloodingFactor()
     End Sub
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
-        yayaya()
+        CalculateWeight()
     End Sub
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         projecto = TextBox11.Text
@@ -38,11 +38,11 @@ Public Class Form1
         namo = TextBox19.Text
         specifco = TextBox9.Text
         fillingo = (q / ncylin).ToString("0.00") & " kg"
-        reporto(False)
+        WriteReport(False)
         Form3.Show()
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        diso(Me, False, 1)
+        LockInputs(Me, False, 1)
     End Sub
     Private Sub Numeric_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox6.KeyPress, TextBox21.KeyPress, TextBox4.KeyPress, ComboBox3.KeyPress
         e.Handled = OnlyNumeric(Asc(e.KeyChar))

@@ -40,11 +40,11 @@ Module Module1
     Public rationo As String = ""
     Public temeraturo As String = ""
     Public altitudo As String = ""
-    Sub diso(mama As System.Windows.Forms.Form, yesooo As Boolean, naso As Integer)
-        ' Only naso = 1 does anything; any other value leaves the form untouched. True locks all
-        ' inputs once a result is shown, and False unlocks them for a new entry. Both branches
+    Sub LockInputs(form As System.Windows.Forms.Form, locked As Boolean, formNumber As Integer)
+        ' Only formNumber = 1 does anything; any other value leaves the form untouched. True locks
+        ' all inputs once a result is shown, and False unlocks them for a new entry. Both branches
         ' stamp TextBox15 with today's date as dd/MM/yyyy.
-        If yesooo = True And naso = 1 Then
+        If locked = True And formNumber = 1 Then
             With Form1
                 .TextBox1.Enabled = False
                 .TextBox2.Enabled = False
@@ -74,7 +74,7 @@ Module Module1
                 ' SendKeys goes to whichever control has focus at that moment.
                 SendKeys.Send("{F4}")
             End With
-        ElseIf yesooo = False And naso = 1 Then
+        ElseIf locked = False And formNumber = 1 Then
             With Form1
                 .TextBox1.Enabled = True
                 .TextBox2.Enabled = True
@@ -103,7 +103,7 @@ Module Module1
             End With
         End If
     End Sub
-    Sub mayoo()
+    Sub ShowAltitudeFactor()
         Dim myform1 As Form1 = Form1
         ' The band tests use strict bounds, so an altitude exactly on a table value skips them and
         ' is caught by the equality branches below. Those branches set only the text box and leave
@@ -112,25 +112,25 @@ Module Module1
         If (alty = 0 Or alty = 0 Or alty = 0) Then
             myform1.TextBox1.Text = "1"
         ElseIf (alty > 0 And alty < 300) Then
-            gego(300, 0.96)
+            InterpolateAltitudeFactor(300, 0.96)
         ElseIf (alty > 300 And alty < 610) Then
-            gego(610, 0.93)
+            InterpolateAltitudeFactor(610, 0.93)
         ElseIf (alty > 610 And alty < 910) Then
-            gego(910, 0.89)
+            InterpolateAltitudeFactor(910, 0.89)
         ElseIf (alty > 910 And alty < 1220) Then
-            gego(1220, 0.86)
+            InterpolateAltitudeFactor(1220, 0.86)
         ElseIf (alty > 1220 And alty < 1520) Then
-            gego(1520, 0.82)
+            InterpolateAltitudeFactor(1520, 0.82)
         ElseIf (alty > 1520 And alty < 1830) Then
-            gego(1830, 0.78)
+            InterpolateAltitudeFactor(1830, 0.78)
         ElseIf (alty > 1830 And alty < 2130) Then
-            gego(2130, 0.75)
+            InterpolateAltitudeFactor(2130, 0.75)
         ElseIf (alty > 2130 And alty < 2450) Then
-            gego(2450, 0.72)
+            InterpolateAltitudeFactor(2450, 0.72)
         ElseIf (alty > 2450 And alty < 2740) Then
-            gego(2740, 0.69)
+            InterpolateAltitudeFactor(2740, 0.69)
         ElseIf (alty > 2740 And alty < 3050) Then
-            gego(3050, 0.66)
+            InterpolateAltitudeFactor(3050, 0.66)
 
         ElseIf (alty = 300) Then
             myform1.TextBox1.Text = "0.96"
@@ -163,24 +163,25 @@ Module Module1
         ' Clears only this local reference; the default Form1 instance is unaffected.
         myform1 = Nothing
     End Sub
-    Sub gego(j As Double, k As Double)
-        Dim yyyy, hhhh As Double
+    Sub InterpolateAltitudeFactor(tableAltitude As Double, tableFactor As Double)
+        Dim drop, hhhh As Double
         hhhh = alty
-        ' Linear interpolation from 1.0 at sea level down to k at altitude j. For alty = 150 with
-        ' j = 300 and k = 0.96: (0.04 × 150) / 300 = 0.02, so the factor is 0.98.
-        yyyy = ((1.0 - k) * hhhh) / j
+        ' Linear interpolation from 1.0 at sea level down to tableFactor at tableAltitude. For
+        ' alty = 150 with tableAltitude = 300 and tableFactor = 0.96: (0.04 × 150) / 300 = 0.02, so
+        ' the factor is 0.98.
+        drop = ((1.0 - tableFactor) * hhhh) / tableAltitude
         ' FormatNumber shows four decimals, while ca keeps the unrounded value.
-        Form1.TextBox1.Text = Convert.ToString(FormatNumber(1.0 - yyyy, 4))
-        ca = 1.0 - yyyy
+        Form1.TextBox1.Text = Convert.ToString(FormatNumber(1.0 - drop, 4))
+        ca = 1.0 - drop
     End Sub
-    Sub dodo()
+    Sub ComputeVolume()
         With Form1
             A = Convert.ToDouble(.TextBox6.Text)
             H = Convert.ToDouble(.TextBox21.Text)
             v = A * H
             .TextBox5.Enabled = True
             .TextBox5.Text = Convert.ToString(v)
-            ' TextBox7 mirrors the volume so that yayaya can read it back from there.
+            ' TextBox7 mirrors the volume so that CalculateWeight can read it back from there.
             .TextBox7.Text = Trim(.TextBox5.Text)
             .TextBox5.Enabled = False
             .TextBox7.Enabled = False
@@ -189,7 +190,7 @@ Module Module1
             .ComboBox3.Select()
         End With
     End Sub
-    Sub checko()
+    Sub CheckInputs()
         With Form1
             ' TextBox4 is replaced by zizo only when the area, TextBox4 and the height are all
             ' filled. Otherwise focus moves to TextBox4 for entry.
@@ -200,7 +201,7 @@ Module Module1
             End If
         End With
     End Sub
-    Sub yayaya()
+    Sub CalculateWeight()
         With Form1
             .TextBox9.Text = s.ToString
             .TextBox8.Text = ratio.ToString
@@ -210,8 +211,8 @@ Module Module1
             ca = Convert.ToDouble(.TextBox1.Text)
             ' Agent weight in kg from volume v, specific volume s and concentration ratio in
             ' percent. For v = 100, s = 0.1373 and ratio = 7: 100 / 0.1373 = 728.33, and 7 / 93 =
-            ' 0.0753, giving about 54.82. s must already be set by rere, and ratio must stay below
-            ' 100 or the second factor has no finite value.
+            ' 0.0753, giving about 54.82. s must already be set by ShowFloodingFactor, and ratio must
+            ' stay below 100 or the second factor has no finite value.
             q = ((v / s) * (ratio / (100.0 - ratio)))
             .TextBox10.Text = q.ToString("0.00")
             fr1 = q
@@ -291,7 +292,7 @@ Module Module1
             .Label42.Text = "The Required Gas Weight=" & Trim(.TextBox17.Text.ToString()) & "Kg"
             .Label42.BackColor = Color.Aqua
             sizo = Trim(.TextBox14.Text)
-            diso(Form1, True, 1)
+            LockInputs(Form1, True, 1)
             .PictureBox3.Enabled = True
         End With
     End Sub
@@ -320,7 +321,7 @@ Module Module1
             isempty = True
         End If
     End Function
-    Sub rere()
+    Sub ShowFloodingFactor()
         ' Reset first, so a ratio and temperature pair missing from the tables leaves s and WV at
         ' zero instead of the previous selection's values.
         s = 0
@@ -646,9 +647,9 @@ Module Module1
             Return False
         End Try
     End Function
-    Sub reporto(repo As Boolean)
-        ' The report's flooding correction factor is taken from WV, which rere sets to the
-        ' flooding factor, and leaves at 0 for a pair missing from its tables.
+    Sub WriteReport(save As Boolean)
+        ' The report's flooding correction factor is taken from WV, which ShowFloodingFactor sets to
+        ' the flooding factor, and leaves at 0 for a pair missing from its tables.
         cf = WV
         With Form3
             ' The font is built from the current size, so it grows by two points on every call.
@@ -675,8 +676,8 @@ Module Module1
                 .ListBox1.Items.Add("Altitude Correction Factor = " & ca)
                 .ListBox1.Items.Add("Flooding Correction Factor = " & cf)
                 .ListBox1.Items.Add("[ w = (V/s) X (c/(100-c) ] kg ")
-                ' Recomputes the unrounded weight; the next line reports q after yayaya rounded it
-                ' up to the half kilogram.
+                ' Recomputes the unrounded weight; the next line reports q after CalculateWeight
+                ' rounded it up to the half kilogram.
                 .ListBox1.Items.Add("w = " & ((v / s) * (ratio / (100.0 - ratio))) & " kg ")
                 .ListBox1.Items.Add("w = " & q & " kg ")
                 .ListBox1.Items.Add("Number of Cylinders = " & ncylin)
@@ -684,7 +685,7 @@ Module Module1
                 .ListBox1.Items.Add("Filling capacity of each cylinder = " & fillingo)
                 .ListBox1.Items.Add("ـــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــ")
             End If
-            If repo = True Then
+            If save = True Then
                 If SetSave.ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' The second argument opens the file for appending, so saving to an existing
                     ' file adds this report after its old contents.
