@@ -5,17 +5,17 @@
 Public Class Form1
     Private Sub TextBox21_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox21.KeyDown
         If e.KeyCode = Keys.Enter Then
-            zizo = Val(TextBox4.Text)
+            roomNumber = Val(TextBox4.Text)
             CheckInputs()
             If Not (isempty(TextBox6.Text) Or isempty(TextBox4.Text) Or isempty(TextBox21.Text)) Then ComputeVolume()
         End If
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        rationo = ComboBox1.Text
+        ratioText = ComboBox1.Text
         ratio = Val(ComboBox1.Text)
     End Sub
     Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
-        altitudo = ComboBox3.Text
+        altitudeText = ComboBox3.Text
         alty = Val(ComboBox3.Text)
         ShowAltitudeFactor()
     End Sub
@@ -32,12 +32,12 @@ Public Class Form1
         CalculateWeight()
     End Sub
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
-        projecto = TextBox11.Text
-        buildo = TextBox12.Text
-        roomo = TextBox4.Text
-        namo = TextBox19.Text
-        specifco = TextBox9.Text
-        fillingo = (q / ncylin).ToString("0.00") & " kg"
+        projectName = TextBox11.Text
+        buildingName = TextBox12.Text
+        room = TextBox4.Text
+        roomName = TextBox19.Text
+        specificVolume = TextBox9.Text
+        fillingCapacity = (q / ncylin).ToString("0.00") & " kg"
         WriteReport(False)
         Form3.Show()
     End Sub

@@ -12,9 +12,9 @@ Module Module1
     Public openproj As Boolean
     Public openbuild As Boolean
     Public L, W, H As Double
-    Public alty, cylindo, ratio, lengtho, widtho, heighto, volumo, qto, xxxd, zizo As Double
-    Public sizo, specifco, str, strr, projecto, buildo, roomo, hazardo, descripto, dito, serialo, cpuo, buildong As String
-    Public namo As String = ""
+    Public alty, cylindo, ratio, lengtho, widtho, heighto, volumo, qto, xxxd, roomNumber As Double
+    Public cylinderSize, specificVolume, str, strr, projectName, buildingName, room, hazardLevel, descripto, dito, serialo, cpuo, buildong As String
+    Public roomName As String = ""
     Public dato As Date
     Public xCurrentTextValue As String
     Public cylindero, ncylin, ido As Integer
@@ -24,7 +24,7 @@ Module Module1
     Public i As Integer
     Public spvo As Double
     Public WV As Double
-    Public fillingo As String
+    Public fillingCapacity As String
     Public arro() As Integer
     Public mystring As String()
     Public Lodoo As Boolean = False
@@ -37,9 +37,9 @@ Module Module1
     Public shosho As Boolean = True
     Public WSL, SMAX, cc, s, qsl, qadj, oldca As Double
     Public counterr As Integer = 0
-    Public rationo As String = ""
-    Public temeraturo As String = ""
-    Public altitudo As String = ""
+    Public ratioText As String = ""
+    Public temperature As String = ""
+    Public altitudeText As String = ""
     Sub LockInputs(form As System.Windows.Forms.Form, locked As Boolean, formNumber As Integer)
         ' Only formNumber = 1 does anything; any other value leaves the form untouched. True locks
         ' all inputs once a result is shown, and False unlocks them for a new entry. Both branches
@@ -159,7 +159,7 @@ Module Module1
         ' text is restored.
         myform1.ComboBox2.Enabled = True
         myform1.ComboBox2.Select()
-        myform1.ComboBox2.Text = Trim(temeraturo)
+        myform1.ComboBox2.Text = Trim(temperature)
         ' Clears only this local reference; the default Form1 instance is unaffected.
         myform1 = Nothing
     End Sub
@@ -185,17 +185,17 @@ Module Module1
             .TextBox7.Text = Trim(.TextBox5.Text)
             .TextBox5.Enabled = False
             .TextBox7.Enabled = False
-            hazardo = Trim(.TextBox18.Text)
+            hazardLevel = Trim(.TextBox18.Text)
             .ComboBox3.Enabled = True
             .ComboBox3.Select()
         End With
     End Sub
     Sub CheckInputs()
         With Form1
-            ' TextBox4 is replaced by zizo only when the area, TextBox4 and the height are all
-            ' filled. Otherwise focus moves to TextBox4 for entry.
+            ' TextBox4 is replaced by roomNumber only when the area, TextBox4 and the height are
+            ' all filled. Otherwise focus moves to TextBox4 for entry.
             If isempty(.TextBox6.Text) = False And isempty(.TextBox4.Text) = False And isempty(.TextBox21.Text) = False Then
-                .TextBox4.Text = zizo.ToString
+                .TextBox4.Text = roomNumber.ToString
             Else
                 .TextBox4.Select()
             End If
@@ -291,7 +291,7 @@ Module Module1
             End If
             .Label42.Text = "The Required Gas Weight=" & Trim(.TextBox17.Text.ToString()) & "Kg"
             .Label42.BackColor = Color.Aqua
-            sizo = Trim(.TextBox14.Text)
+            cylinderSize = Trim(.TextBox14.Text)
             LockInputs(Form1, True, 1)
             .PictureBox3.Enabled = True
         End With
@@ -328,301 +328,301 @@ Module Module1
         WV = 0
         With Form1
             .TextBox3.Enabled = True
-            temeraturo = Trim(.ComboBox2.Text)
+            temperature = Trim(.ComboBox2.Text)
             ' s depends only on the temperature and is the same in every ratio case; only the
             ' TextBox3 figure changes with the ratio.
-            Select Case Trim(rationo)
+            Select Case Trim(ratioText)
                 ' Only this ratio accepts every whole degree in a five-degree band and also sets
                 ' spvo. The other ratios accept only 10, 15, 20, 25, 30, 35 and 40°C.
                 Case "6%"
-                    If temeraturo = "10°C" Or temeraturo = "11°C" Or temeraturo = "12°C" Or temeraturo = "13°C" Or temeraturo = "14°C" Then
+                    If temperature = "10°C" Or temperature = "11°C" Or temperature = "12°C" Or temperature = "13°C" Or temperature = "14°C" Then
                         .TextBox3.Text = "0.4834"
                         s = 0.132
                         spvo = 0.132
                         WV = 0.4834
-                    ElseIf temeraturo = "15°C" Or temeraturo = "16°C" Or temeraturo = "17°C" Or temeraturo = "18°C" Or temeraturo = "19°C" Then
+                    ElseIf temperature = "15°C" Or temperature = "16°C" Or temperature = "17°C" Or temperature = "18°C" Or temperature = "19°C" Then
                         .TextBox3.Text = "0.4740"
                         s = 0.1347
                         spvo = 0.1347
                         WV = 0.474
-                    ElseIf temeraturo = "20°C" Or temeraturo = "21°C" Or temeraturo = "22°C" Or temeraturo = "23°C" Or temeraturo = "24°C" Then
+                    ElseIf temperature = "20°C" Or temperature = "21°C" Or temperature = "22°C" Or temperature = "23°C" Or temperature = "24°C" Then
                         .TextBox3.Text = "0.4650"
                         s = 0.1373
                         spvo = 0.1373
                         WV = 0.465
-                    ElseIf temeraturo = "25°C" Or temeraturo = "26°C" Or temeraturo = "27°C" Or temeraturo = "28°C" Or temeraturo = "29°C" Then
+                    ElseIf temperature = "25°C" Or temperature = "26°C" Or temperature = "27°C" Or temperature = "28°C" Or temperature = "29°C" Then
                         .TextBox3.Text = "0.4564"
                         s = 0.1399
                         spvo = 0.1399
                         WV = 0.4564
-                    ElseIf temeraturo = "30°C" Or temeraturo = "31°C" Or temeraturo = "32°C" Or temeraturo = "33°C" Or temeraturo = "34°C" Then
+                    ElseIf temperature = "30°C" Or temperature = "31°C" Or temperature = "32°C" Or temperature = "33°C" Or temperature = "34°C" Then
                         .TextBox3.Text = "0.4481"
                         s = 0.1425
                         spvo = 0.1425
                         WV = 0.4481
-                    ElseIf temeraturo = "35°C" Or temeraturo = "36°C" Or temeraturo = "37°C" Or temeraturo = "38°C" Or temeraturo = "39°C" Then
+                    ElseIf temperature = "35°C" Or temperature = "36°C" Or temperature = "37°C" Or temperature = "38°C" Or temperature = "39°C" Then
                         .TextBox3.Text = "0.4401"
                         s = 0.145
                         spvo = 0.145
                         WV = 0.4401
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.4324"
                         s = 0.1476
                         spvo = 0.1476
                     End If
                 Case "6.25%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = "0.5051"
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = "0.4949"
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = "0.4856"
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = "0.4765"
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = "0.4678"
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = "0.4598"
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.4517"
                         s = 0.1476
                     End If
                 Case "6.5%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = "0.5267"
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = "0.5161"
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = "0.5063"
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = "0.4969"
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = "0.4879"
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = "0.4794"
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.4710"
                         s = 0.1476
                     End If
                 Case "6.8%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = "0.5527"
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = "0.5417"
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = "0.5314"
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = "0.5215"
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = "0.5120"
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = "0.5032"
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.4943"
                         s = 0.1476
                     End If
                 Case "7%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = "0.5700"
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = "0.5589"
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = "0.5483"
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = "0.5382"
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = "0.5284"
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = "0.5190"
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.5099"
                         s = 0.1476
                     End If
                 Case "7.6%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         ' These rows format a Double with ToString, so the text carries full
                         ' precision and the current culture's decimal separator, unlike the fixed
                         ' strings in the other cases.
                         .TextBox3.Text = (0.6222689999999999).ToString()
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = (0.6101511299999999).ToString()
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = (0.59857911).ToString()
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = (0.5875529399999999).ToString()
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = (0.5768542799999999).ToString()
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = (0.5665922999999999).ToString()
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = (0.55665783).ToString()
                         s = 0.1476
                     End If
                 Case "8%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = "0.6585"
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = "0.6457"
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = "0.6335"
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = "0.6217"
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = "0.6104"
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = "0.5996"
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.5891"
                         s = 0.1476
                     End If
                 Case "8.7%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = (0.7200038999999999).ToString()
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = (0.70600838).ToString()
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = (0.6926688999999999).ToString()
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = (0.67976678).ToString()
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = (0.66741136).ToString()
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = (0.65560264).ToString()
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = (0.6441219399999999).ToString()
                         s = 0.1476
                     End If
                 Case "9%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = "0.7490"
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = "0.7344"
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = "0.7205"
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = "0.7071"
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = "0.6943"
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = "0.6819"
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.6701"
                         s = 0.1476
                     End If
                 Case "10%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = "0.8414"
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = "0.8251"
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = "0.8094"
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = "0.7944"
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = "0.7800"
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = "0.7661"
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.7528"
                         s = 0.1476
                     End If
                 Case "11%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = "0.9360"
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = "0.9178"
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = "0.9004"
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = "0.8837"
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = "0.8676"
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = "0.8522"
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.8374"
                         s = 0.1476
                     End If
                 Case "12%"
-                    If temeraturo = "10°C" Then
+                    If temperature = "10°C" Then
                         .TextBox3.Text = "1.0327"
                         s = 0.132
-                    ElseIf temeraturo = "15°C" Then
+                    ElseIf temperature = "15°C" Then
                         .TextBox3.Text = "1.0126"
                         s = 0.1347
-                    ElseIf temeraturo = "20°C" Then
+                    ElseIf temperature = "20°C" Then
                         .TextBox3.Text = "0.9934"
                         s = 0.1373
-                    ElseIf temeraturo = "25°C" Then
+                    ElseIf temperature = "25°C" Then
                         .TextBox3.Text = "0.9750"
                         s = 0.1399
-                    ElseIf temeraturo = "30°C" Then
+                    ElseIf temperature = "30°C" Then
                         .TextBox3.Text = "0.9573"
                         s = 0.1425
-                    ElseIf temeraturo = "35°C" Then
+                    ElseIf temperature = "35°C" Then
                         .TextBox3.Text = "0.9402"
                         s = 0.145
-                    ElseIf temeraturo = "40°C" Then
+                    ElseIf temperature = "40°C" Then
                         .TextBox3.Text = "0.9240"
                         s = 0.1476
                     End If
@@ -661,17 +661,17 @@ Module Module1
 
                 .ListBox1.Items.Add(Today)
                 .ListBox1.Items.Add("FM200 Clean Agent Calculation.")
-                .ListBox1.Items.Add("Project Name : " & projecto)
-                .ListBox1.Items.Add("Building Name : " & buildo)
-                .ListBox1.Items.Add("Room NO. : " & roomo)
-                .ListBox1.Items.Add("Room Name (Space) : " & namo)
-                .ListBox1.Items.Add("Hazard Level : " & hazardo)
+                .ListBox1.Items.Add("Project Name : " & projectName)
+                .ListBox1.Items.Add("Building Name : " & buildingName)
+                .ListBox1.Items.Add("Room NO. : " & room)
+                .ListBox1.Items.Add("Room Name (Space) : " & roomName)
+                .ListBox1.Items.Add("Hazard Level : " & hazardLevel)
                 .ListBox1.Items.Add("Area = " & A & " m2 ")
                 .ListBox1.Items.Add("Height = " & H & " m ")
                 .ListBox1.Items.Add("Volume = " & v & " m3 ")
                 .ListBox1.Items.Add("Concentration Ratio = " & ratio & " % ")
-                .ListBox1.Items.Add("Design Temperature = " & temeraturo)
-                .ListBox1.Items.Add("Specific Volume = " & specifco & " kg/m3 ")
+                .ListBox1.Items.Add("Design Temperature = " & temperature)
+                .ListBox1.Items.Add("Specific Volume = " & specificVolume & " kg/m3 ")
                 .ListBox1.Items.Add("Altitude = " & alty & " m, From Sea Level ")
                 .ListBox1.Items.Add("Altitude Correction Factor = " & ca)
                 .ListBox1.Items.Add("Flooding Correction Factor = " & cf)
@@ -681,8 +681,8 @@ Module Module1
                 .ListBox1.Items.Add("w = " & ((v / s) * (ratio / (100.0 - ratio))) & " kg ")
                 .ListBox1.Items.Add("w = " & q & " kg ")
                 .ListBox1.Items.Add("Number of Cylinders = " & ncylin)
-                .ListBox1.Items.Add("Size of Cylinder = " & sizo & " Lit. ")
-                .ListBox1.Items.Add("Filling capacity of each cylinder = " & fillingo)
+                .ListBox1.Items.Add("Size of Cylinder = " & cylinderSize & " Lit. ")
+                .ListBox1.Items.Add("Filling capacity of each cylinder = " & fillingCapacity)
                 .ListBox1.Items.Add("ـــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــــ")
             End If
             If save = True Then
