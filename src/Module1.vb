@@ -104,13 +104,12 @@ Module Module1
         End If
     End Sub
     Sub ShowAltitudeFactor()
-        Dim myform1 As Form1 = Form1
         ' The band tests use strict bounds, so an altitude exactly on a table value skips them and
         ' is caught by the equality branches below. Those branches set only the text box and leave
         ' ca unchanged. A negative altitude matches no branch, and TextBox1 keeps its previous
         ' text.
-        If (alty = 0 Or alty = 0 Or alty = 0) Then
-            myform1.TextBox1.Text = "1"
+        If (alty = 0) Then
+            Form1.TextBox1.Text = "1"
         ElseIf (alty > 0 And alty < 300) Then
             InterpolateAltitudeFactor(300, 0.96)
         ElseIf (alty > 300 And alty < 610) Then
@@ -133,45 +132,42 @@ Module Module1
             InterpolateAltitudeFactor(3050, 0.66)
 
         ElseIf (alty = 300) Then
-            myform1.TextBox1.Text = "0.96"
+            Form1.TextBox1.Text = "0.96"
         ElseIf (alty = 610) Then
-            myform1.TextBox1.Text = "0.93"
+            Form1.TextBox1.Text = "0.93"
         ElseIf (alty = 910) Then
-            myform1.TextBox1.Text = "0.89"
+            Form1.TextBox1.Text = "0.89"
         ElseIf (alty = 1220) Then
-            myform1.TextBox1.Text = "0.86"
+            Form1.TextBox1.Text = "0.86"
         ElseIf (alty = 1520) Then
-            myform1.TextBox1.Text = "0.82"
+            Form1.TextBox1.Text = "0.82"
         ElseIf (alty = 1830) Then
-            myform1.TextBox1.Text = "0.78"
+            Form1.TextBox1.Text = "0.78"
         ElseIf (alty = 2130) Then
-            myform1.TextBox1.Text = "0.75"
+            Form1.TextBox1.Text = "0.75"
         ElseIf (alty = 2450) Then
-            myform1.TextBox1.Text = "0.72"
+            Form1.TextBox1.Text = "0.72"
         ElseIf (alty = 2740) Then
-            myform1.TextBox1.Text = "0.69"
+            Form1.TextBox1.Text = "0.69"
         ElseIf (alty = 3050) Then
-            myform1.TextBox1.Text = "0.66"
+            Form1.TextBox1.Text = "0.66"
         ElseIf (alty > 3050) Then
-            myform1.TextBox1.Text = "0.66"
+            Form1.TextBox1.Text = "0.66"
         End If
         ' After the altitude factor, focus moves on to the temperature list and its last chosen
         ' text is restored.
-        myform1.ComboBox2.Enabled = True
-        myform1.ComboBox2.Select()
-        myform1.ComboBox2.Text = Trim(temperature)
-        ' Clears only this local reference; the default Form1 instance is unaffected.
-        myform1 = Nothing
+        Form1.ComboBox2.Enabled = True
+        Form1.ComboBox2.Select()
+        Form1.ComboBox2.Text = Trim(temperature)
     End Sub
     Sub InterpolateAltitudeFactor(tableAltitude As Double, tableFactor As Double)
-        Dim drop, hhhh As Double
-        hhhh = alty
+        Dim drop As Double
         ' Linear interpolation from 1.0 at sea level down to tableFactor at tableAltitude. For
         ' alty = 150 with tableAltitude = 300 and tableFactor = 0.96: (0.04 × 150) / 300 = 0.02, so
         ' the factor is 0.98.
-        drop = ((1.0 - tableFactor) * hhhh) / tableAltitude
+        drop = ((1.0 - tableFactor) * alty) / tableAltitude
         ' FormatNumber shows four decimals, while ca keeps the unrounded value.
-        Form1.TextBox1.Text = Convert.ToString(FormatNumber(1.0 - drop, 4))
+        Form1.TextBox1.Text = FormatNumber(1.0 - drop, 4)
         ca = 1.0 - drop
     End Sub
     Sub ComputeVolume()
@@ -289,7 +285,7 @@ Module Module1
                     ncylin = 2
                 End If
             End If
-            .Label42.Text = "The Required Gas Weight=" & Trim(.TextBox17.Text.ToString()) & "Kg"
+            .Label42.Text = "The Required Gas Weight=" & Trim(.TextBox17.Text) & "Kg"
             .Label42.BackColor = Color.Aqua
             cylinderSize = Trim(.TextBox14.Text)
             LockInputs(Form1, True, 1)
